@@ -1,6 +1,3 @@
-Imports System.Globalization
-Imports System.Reflection
-
 ' Drives the forms as a user does: type, choose the unit, press the button, read Label5.
 Public Class FormTests
     Implements IDisposable
