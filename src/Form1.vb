@@ -18,8 +18,8 @@ Public Class Form1
             masstab = 100000
         End If
 
-        If (TextBox1.Text = "") Then MsgBox("Sie müssen einen glaubhaften Wert eingeben")
-        If (TextBox1.Text = "") Then Exit Sub
+        If (Not IsNumeric(TextBox1.Text)) Then MsgBox("Sie müssen einen glaubhaften Wert eingeben")
+        If (Not IsNumeric(TextBox1.Text)) Then Exit Sub
 
         wert1 = CDbl(TextBox1.Text)
         wert1 = wert1 * masstab

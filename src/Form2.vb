@@ -28,13 +28,12 @@ Public Class Form2
 
         End If
 
-        If TextBox1.Text = "" Then
+        If Not IsNumeric(TextBox1.Text) Then
             MsgBox("Sie müssen einen glaubhaften Wert eingeben")
             Return
         End If
 
-        ' The text is converted to a number here, so non-numeric input throws
-        ' InvalidCastException; zero returns without a message.
+        ' The text is converted to a number here; zero returns without a message.
         If TextBox1.Text = 0 Then
 
             Return

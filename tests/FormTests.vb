@@ -51,6 +51,8 @@ Public Class FormTests
         Dim form As New Form1()
         form.Show()
         Assert.Equal("Sie müssen einen glaubhaften Wert eingeben", MessageOf(form.Button1))
+        form.TextBox1.Text = "abc"
+        Assert.Equal("Sie müssen einen glaubhaften Wert eingeben", MessageOf(form.Button1))
         Assert.Equal("Ergebnis", form.Label5.Text)
         form.TextBox1.Text = "1"
         For Each unit In {form.optmasstab1, form.optmasstab2, form.optmasstab3}
@@ -85,6 +87,8 @@ Public Class FormTests
     Public Sub Form2ComparesTheEstimateInEachUnitWithTheBallsWeight()
         Dim form As New Form2()
         form.Show()
+        Assert.Equal("Sie müssen einen glaubhaften Wert eingeben", MessageOf(form.Button1))
+        form.TextBox1.Text = "abc"
         Assert.Equal("Sie müssen einen glaubhaften Wert eingeben", MessageOf(form.Button1))
         form.TextBox1.Text = "0"
         Assert.Null(MessageOf(form.Button1))
