@@ -57,9 +57,9 @@ Public Class Form2
 
         Label5.Text = " Ihre Annahme liegt etwa bei " &
       " " & Format(gew_diff, "#,###.##") & " %  des wirklichen Wertes!" &
-      Chr(13) & Chr(10) & "Dieser liegt bei " & Format(gewichtswerte, "#,###.##") & "Gramm ," &
-      Chr(13) & Chr(10) & "ausgehend von einem spezifischen Gewicht von Stahl von 7,8 Gramm pro cm!" &
-      Chr(13) & Chr(10) & "kann das ja jeder selbst ausrechnen"
+      vbCrLf & "Dieser liegt bei " & Format(gewichtswerte, "#,###.##") & "Gramm ," &
+      vbCrLf & "ausgehend von einem spezifischen Gewicht von Stahl von 7,8 Gramm pro cm!" &
+      vbCrLf & "kann das ja jeder selbst ausrechnen"
 
     End Sub
 
