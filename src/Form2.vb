@@ -6,16 +6,16 @@ Public Class Form2
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' Factor to grams; Gewmasstab2 starts checked, so this is always 1, 1000 or 1000000.
-        Dim wV As Integer
+        Dim gewmasstab As Integer
         If Gewmasstab1.Checked = True Then
 
-            wV = 1
+            gewmasstab = 1
 
         End If
 
         If Gewmasstab2.Checked = True Then
 
-            wV = 1000
+            gewmasstab = 1000
 
 
         End If
@@ -23,7 +23,7 @@ Public Class Form2
 
         If Gewmasstab3.Checked = True Then
 
-            wV = 1000000
+            gewmasstab = 1000000
 
 
         End If
@@ -43,7 +43,7 @@ Public Class Form2
         werthilfe = TextBox1.Text 'ich brauche halt einen WERT als Number zum ver-und umrechnen!!!
 
 
-        werthilfe = werthilfe * wV 'jetzt sind wir bei Gramm
+        werthilfe = werthilfe * gewmasstab 'jetzt sind wir bei Gramm
 
 
         Dim gewichtswerte As Double
