@@ -4,10 +4,10 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Factor that converts the entry to centimetres, the unit of wert2: cm 1, m 100, km
+        ' Factor that converts the entry to centimetres, the unit of anstieg: cm 1, m 100, km
         ' 100000.
         Dim masstab As Integer
-        Dim wert1 As Double
+        Dim annahme As Double
         If optmasstab1.Checked = True Then
             masstab = 1
         End If
@@ -21,20 +21,20 @@ Public Class Form1
         If (Not IsNumeric(TextBox1.Text)) Then MsgBox("Sie müssen einen glaubhaften Wert eingeben")
         If (Not IsNumeric(TextBox1.Text)) Then Exit Sub
 
-        wert1 = CDbl(TextBox1.Text)
-        wert1 = wert1 * masstab
-        Dim wert2 As Double
+        annahme = CDbl(TextBox1.Text)
+        annahme = annahme * masstab
+        Dim anstieg As Double
         ' Height in cm: 7e9 people × 75 kg = 5.25e8 m³ of water, spread over 536 km² = 5.36e8 m²,
         ' gives 0.9795 m.
-        wert2 = 97.94776119402985 'Wasserspiegel:  97.947761194 cm  wenn alle Menschen in Bodesee bedingungsgemäß im sichtbaren Bereich 
+        anstieg = 97.94776119402985 'Wasserspiegel:  97.947761194 cm  wenn alle Menschen in Bodesee bedingungsgemäß im sichtbaren Bereich 
         '                                       des Bodenseeufer baden würden.
 
-        Dim wert3 As Double
-        wert3 = wert1 / wert2 * 100
+        Dim prozent As Double
+        prozent = annahme / anstieg * 100
 
 
         ' Appends to Label5, so results of earlier clicks stay visible.
-        Label5.Text = Label5.Text + vbCrLf + " Ihre Annahme liegt bei etwa:  " + Format(wert3, "#,###.##") + " %  des fiktiven Wertes!" + vbCrLf + "Dieser liegt bei " & Fix(wert2) & "cm ," + vbCrLf + "ausgehend von 7 Milliarden Menschen à 75 kg und 1 kg = 1 dm^3 bei einer " + vbCrLf + "Fläche des Bodensees von 536 km^2 !"
+        Label5.Text = Label5.Text + vbCrLf + " Ihre Annahme liegt bei etwa:  " + Format(prozent, "#,###.##") + " %  des fiktiven Wertes!" + vbCrLf + "Dieser liegt bei " & Fix(anstieg) & "cm ," + vbCrLf + "ausgehend von 7 Milliarden Menschen à 75 kg und 1 kg = 1 dm^3 bei einer " + vbCrLf + "Fläche des Bodensees von 536 km^2 !"
 
 
     End Sub
